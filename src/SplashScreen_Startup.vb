@@ -1,0 +1,3 @@
+Partial Public NotInheritable Class SplashScreen_Startup
+    Inherits System.Windows.Forms.Form
+End Class
