@@ -97,7 +97,7 @@ Public Class Form1
     Sub LoadCallMan(ByVal index As Integer)
     End Sub
 
-    Private Sub AXLtest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AXLtest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The INI path is built from the current working directory, not the executable's folder,
         ' so starting the tool from another directory reads and writes a different config.ini.
         ConfigFile = New ConfigC(Directory.GetCurrentDirectory + "\config.ini")
@@ -173,7 +173,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub B_Generate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_Generate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate.Click
 
         Dim sBuilder As New System.Text.StringBuilder()
         ' The request body is built only when service parameters are selected. Otherwise sBuilder
@@ -237,7 +237,7 @@ Public Class Form1
 
 #End Region
 
-    Private Sub B_Dir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B_Dir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Dir.Click
         Dim result As System.Windows.Forms.DialogResult
 
         result = FolderBrowserDialog1.ShowDialog

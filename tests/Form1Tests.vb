@@ -1,0 +1,41 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class Form1Tests
+    <Fact>
+    Public Sub ConfigSavedOnConfigTabLoadsBackInNextForm1()
+        Dim startDir As String = Directory.GetCurrentDirectory()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(dir)
+        Try
+            File.WriteAllLines(Path.Combine(dir, "config.ini"), {"[Report_Generation]", "LastGeneratedReport=Site A"})
+            Directory.SetCurrentDirectory(dir)
+            Dim first As New Form1()
+            first.Show()
+            CType(Find(first, "TabControl1"), TabControl).SelectedTab = CType(Find(first, "Config"), TabPage)
+            Find(first, "T_IP").Text = "10.1.2.3"
+            Find(first, "T_User").Text = "admin"
+            Find(first, "T_password").Text = "secret"
+            CType(Find(first, "B_CfgSave"), Button).PerformClick()
+            Assert.Equal({"[Report_Generation]", "LastGeneratedReport=Site A", "[Callmanager]", "IP=10.1.2.3", "user=admin", "password=secret"},
+                         File.ReadAllLines(Path.Combine(dir, "config.ini")))
+
+            Dim second As New Form1()
+            second.Show()
+            Assert.Equal("10.1.2.3", Find(second, "T_IP").Text)
+            Assert.Equal("admin", Find(second, "T_User").Text)
+            Assert.Equal("secret", Find(second, "T_password").Text)
+            Assert.Equal("Site A", Find(second, "T_Report").Text)
+            Assert.Equal("Ready", Find(second, "L_Detail").Text)
+            Assert.Equal("Ready", Find(second, "L_Total").Text)
+        Finally
+            Directory.SetCurrentDirectory(startDir)
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    Private Shared Function Find(ByVal form As Form, ByVal name As String) As Control
+        Return form.Controls.Find(name, True)(0)
+    End Function
+End Class
