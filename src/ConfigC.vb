@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Collections.Generic
 
 ''' <summary>
 ''' Reads and writes an INI file of [section] headers and key=value lines. Section and key names
