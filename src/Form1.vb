@@ -98,9 +98,9 @@ Public Class Form1
     End Sub
 
     Private Sub AXLtest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The INI path is built from the current working directory, not the executable's folder,
-        ' so starting the tool from another directory reads and writes a different config.ini.
-        ConfigFile = New ConfigC(Directory.GetCurrentDirectory + "\config.ini")
+        ' The INI path is built from the executable's folder, so the same config.ini is read and
+        ' written whatever the working directory.
+        ConfigFile = New ConfigC(My.Application.Info.DirectoryPath + "\config.ini")
             ' The section and key names here must match those written in B_CfgSave_Click exactly,
             ' or saved settings will not load back.
             T_IP.Text = ConfigFile.IniReadValue("Callmanager", "IP")
@@ -144,9 +144,7 @@ Public Class Form1
     Function MyLog() As Boolean
 
         Try
-            ' This holds the literal text <LF>, not a line break, so the header entries end up on
-            ' one physical line.
-            Dim CRLF = "<LF>"
+            Dim CRLF = vbCrLf
             Dim myFile As String
             ' The path is relative to the working directory, and WriteAllText does not create
             ' folders, so a missing Detailed_Data/logs makes this throw and MyLog return False. hh

@@ -8,8 +8,9 @@ Public Class Form1Tests
         Dim startDir As String = Directory.GetCurrentDirectory()
         Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dir)
+        Dim ini As String = Path.Combine(Path.GetDirectoryName(GetType(Form1).Assembly.Location), "config.ini")
         Try
-            File.WriteAllLines(Path.Combine(dir, "config.ini"), {"[Report_Generation]", "LastGeneratedReport=Site A"})
+            File.WriteAllLines(ini, {"[Report_Generation]", "LastGeneratedReport=Site A"})
             Directory.SetCurrentDirectory(dir)
             Dim first As New Form1()
             first.Show()
@@ -19,7 +20,7 @@ Public Class Form1Tests
             Find(first, "T_password").Text = "secret"
             CType(Find(first, "B_CfgSave"), Button).PerformClick()
             Assert.Equal({"[Report_Generation]", "LastGeneratedReport=Site A", "[Callmanager]", "IP=10.1.2.3", "user=admin", "password=secret"},
-                         File.ReadAllLines(Path.Combine(dir, "config.ini")))
+                         File.ReadAllLines(ini))
 
             Dim second As New Form1()
             second.Show()
@@ -32,6 +33,7 @@ Public Class Form1Tests
         Finally
             Directory.SetCurrentDirectory(startDir)
             Directory.Delete(dir, True)
+            File.Delete(ini)
         End Try
     End Sub
 
