@@ -18,9 +18,9 @@ Public Class Ccsv
 
         'AVOID SINGLE COMA HERE
 
-        If CountQouma > 1 Then
-            ' Split yields two or more parts only when the text holds a comma, and then the
-            ' whole line becomes one quoted field: a,"b" is written as "a,""b""".
+        If CountQouma > 1 Or text.Contains(Chr(34)) Then
+            ' Split yields two or more parts only when the text holds a comma; then, or when it
+            ' holds a quote, the whole line becomes one quoted field: a,"b" is written as "a,""b""".
             fh.WriteLine(Chr(34) + text + Chr(34))
 
         Else
