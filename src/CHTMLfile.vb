@@ -28,32 +28,32 @@ Public Class Cdeposit
         "a:visited {" & vbTab & "text-decoration : none;" & vbTab & "color:#0000FF}" & vbCrLf & _
         "a:hover {text-decoration : underline;color:#0000FF}" & vbCrLf & _
         "a:active {" & vbTab & "text-decoration : none;" & vbTab & "color:#0000FF}" & vbCrLf & _
-        "/* Bold links -- not working */" & vbCrLf & _
+        "/* Bold links */" & vbCrLf & _
         ".a.link.headermain { " & vbCrLf & _
         vbTab & "font-size: 19px;" & vbCrLf & _
         vbTab & "line-height: 19px;" & vbCrLf & _
-        vbTab & "color:#FF0000" & vbCrLf & _
+        vbTab & "color:#FF0000;" & vbCrLf & _
         vbTab & "font-weight: bold;" & vbCrLf & _
         vbTab & "text-decoration : none;" & vbCrLf & _
         "} " & vbCrLf & _
         "a:visited.headermain { " & vbCrLf & _
         vbTab & "font-size: 14px;" & vbCrLf & _
         vbTab & "line-height: 14px;" & vbCrLf & _
-        vbTab & "color:#FF0000" & vbCrLf & _
+        vbTab & "color:#FF0000;" & vbCrLf & _
         vbTab & "font-weight: bold;" & vbCrLf & _
         vbTab & "text-decoration : none;" & vbCrLf & _
         "} " & vbCrLf & _
         "a:active.headermain { " & vbCrLf & _
         vbTab & "font-size: 14px;" & vbCrLf & _
         vbTab & "line-height: 14px;" & vbCrLf & _
-        vbTab & "color:#FF0000" & vbCrLf & _
+        vbTab & "color:#FF0000;" & vbCrLf & _
         vbTab & "font-weight: bold;" & vbCrLf & _
         vbTab & "text-decoration : none;" & vbCrLf & _
         "} " & vbCrLf & _
         "a:hover.headermain { " & vbCrLf & _
         vbTab & "font-size: 14px;" & vbCrLf & _
         vbTab & "line-height: 14px;" & vbCrLf & _
-        vbTab & "color:#FF0000" & vbCrLf & _
+        vbTab & "color:#FF0000;" & vbCrLf & _
         vbTab & "font-weight: bold;" & vbCrLf & _
         vbTab & "text-decoration : underline;" & vbCrLf & _
         "} " & vbCrLf & _

@@ -761,7 +761,7 @@ Namespace Cisco_AXL
         ''' </summary>
         Private automatedAlternateRoutingCSSField As String
         
-        Private aarNeighborhoodField As XAARNeighborhood
+        Private aarNeighborhoodField As Object
         
         Private loadInformationField As XLoadInformation
         
