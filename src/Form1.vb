@@ -144,15 +144,14 @@ Public Class Form1
     Function MyLog() As Boolean
 
         Try
-            Dim CRLF = vbCrLf
             Dim myFile As String
             ' The path is relative to the working directory, and WriteAllText does not create
             ' folders, so a missing Detailed_Data/logs makes this throw and MyLog return False. hh
             ' is a 12-hour clock with no AM/PM marker, and an existing file of the same name is
             ' overwritten.
             MyLogFile = "Detailed_Data/logs/" + DateTime.Now.ToString("dd-MM-yy_hh-mm-ss") + ".txt"
-            myFile = DateTime.Now + " - " + "1.0" + CRLF
-            myFile = myFile + DateTime.Now + " - " + "Sort of Camel Inventory v1.0" + CRLF
+            myFile = DateTime.Now + " - " + "1.0" + vbCrLf
+            myFile = myFile + DateTime.Now + " - " + "Sort of Camel Inventory v1.0" + vbCrLf
             System.IO.File.WriteAllText(MyLogFile, myFile)
             Return True
         Catch ex As Exception
