@@ -255,7 +255,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_password.TextChanged
+    Private Sub T_password_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_password.TextChanged
 
     End Sub
 
